@@ -7,6 +7,7 @@ Public Class SetTimerDialog
     Public Shared ShutdownTime As Date
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Dim type As String
         If ShutDownRadioButton.Checked Then
             MessageBox.Show("This feature is not yet implemented!", "Invalid option")
             Return
@@ -17,9 +18,9 @@ Public Class SetTimerDialog
             MessageBox.Show("This feature is not yet implemented!", "Invalid option")
             Return
         ElseIf HibernateRadioButton.Checked Then
-            ShutdownType = "Hibernate"
+            type = "Hibernate"
         ElseIf StandbyRadioButton.Checked Then
-            ShutdownType = "Standby"
+            type = "Standby"
         Else
             MessageBox.Show("You must select a shutdown type!", "Missing option")
             Return
@@ -43,6 +44,7 @@ Public Class SetTimerDialog
             Return
         End If
 
+        ShutdownType = type
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
